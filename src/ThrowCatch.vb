@@ -20,9 +20,6 @@ Public Class ThrowCatch
             ' ドライブ又はフォルダが存在しない場合の例外を捕捉
         Catch dnf As DirectoryNotFoundException
             Me.Result_ListBox.Items.Add("ドライブ又はフォルダが存在しません。")
-            ' Rethrows out of the click handler; the later Exception catch of this Try does not
-            ' receive it.
-            Throw
             ' ファイルが存在しない場合の例外を捕捉
         Catch fnf As FileNotFoundException
             Me.Result_ListBox.Items.Add("ファイルが存在しません。")
